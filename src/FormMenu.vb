@@ -9,6 +9,7 @@ Class FormMenu
     End Sub
 
     Private Sub FormMenu_Load(sender As Object, e As System.EventArgs) Handles Me.Load
+        AddHandler Me.MouseWheel, AddressOf FormMenu_MouseWheel
     End Sub
 
     Private Sub FormMenu_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs)
