@@ -21,7 +21,7 @@ Public Class FormMenuTests
         Dim menu = ShowMenu()
         Dim over = menu.Panel1.RectangleToScreen(menu.Panel1.ClientRectangle)
         Dim wheel As New MouseEventArgs(MouseButtons.None, 0, over.X + 10 - menu.Location.X, over.Y + 10 - menu.Location.Y, -120)
-        GetType(Control).GetMethod("OnMouseWheel", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(menu, {wheel})
+        Raise(menu, "OnMouseWheel", wheel)
         Assert.Equal(120, menu.Panel1.VerticalScroll.Value)
         menu.Close()
     End Sub

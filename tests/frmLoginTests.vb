@@ -1,8 +1,4 @@
 Public Class frmLoginTests
-    Private Shared Sub Raise(target As Object, onEvent As String, args As EventArgs)
-        target.GetType().GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {args})
-    End Sub
-
     <Fact>
     Public Sub WithoutAPageTheTimerKeepsPolling()
         Dim login = 邦宁微信助手.My.MyProject.Forms.frmLogin
