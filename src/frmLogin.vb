@@ -125,8 +125,8 @@ Friend Class frmLogin
                 Dim FriendSn As Integer = 0
                 ' Each pass presses Down to move the active highlight, then reads the single div
                 ' with the active class. When its name equals the last recorded one, the highlight
-                ' did not move and the walk ends. Names A, B, B stop on the second B, and adjacent
-                ' contacts with the same name also end the walk.
+                ' did not move and the walk ends; it also ends when no div is active. Names A, B, B
+                ' stop on the second B, and adjacent contacts with the same name also end the walk.
                 While True
                     Application.DoEvents()
                     DownKeyDown(Keys.Down)
@@ -157,10 +157,11 @@ Friend Class frmLogin
                                 LVI.Text = CStr(n1.InnerText & "").Trim
                                 LVI.Group = frmMain.ListView1.Groups.Item("ListViewGroupFriend")
                                 frmMain.ListView1.Items.Add(LVI)
-                                Exit For
+                                Continue While
                             End If
                         End If
                     Next n1
+                    Exit While
                 End While
             Catch ex As Exception
 
@@ -238,12 +239,12 @@ Friend Class frmLogin
                 Application.DoEvents()
                 If frmMain.iszc = False Then
                     Dim gn As String = "邦宁微信助手"
-                    ' In VB, "\n" is the two characters backslash and n rather than a newline. The
-                    ' CRLF replacement below produces the same two characters.
-                    message = message & "\n--来自[" & gn & "]"
+                    ' The tag goes on a line of its own, with the same line break that the CRLF
+                    ' replacement below puts between the message's lines.
+                    message = message & vbLf & "--来自[" & gn & "]"
                 End If
 
-                WebBrowser1.Document.GetElementById("editArea").InnerText = message.Replace(vbCrLf, "\n")
+                WebBrowser1.Document.GetElementById("editArea").InnerText = message.Replace(vbCrLf, vbLf)
                 Application.DoEvents()
                 Threading.Thread.Sleep(10)
                 Application.DoEvents()
@@ -299,7 +300,7 @@ Friend Class frmLogin
     End Sub
     Private Sub frmLogin_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
-    Private Declare Function PostMessage Lib "user32.dll" Alias "PostMessage" (ByVal hwnd As IntPtr, ByVal Msg As UInt32, ByVal wParam As Long, ByVal lParam As Long) As Boolean
+    Private Declare Function PostMessage Lib "user32.dll" Alias "PostMessage" (ByVal hwnd As IntPtr, ByVal Msg As UInt32, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As Boolean
     ''' <summary>
     ''' A key-down and then a key-up for the given virtual-key code are posted to the browser
     ''' control's window, 10 ms apart. PostMessage queues the messages without waiting for them to
