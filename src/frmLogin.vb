@@ -174,16 +174,16 @@ Friend Class frmLogin
     ''' the clipboard is saved and restored; when there was none, SetImage's failure is swallowed
     ''' and the avatar stays on the clipboard.
     ''' </summary>
-    Private Function GetWebImage(ByVal ImgeTag As HtmlElement) As Image
+    Private Function GetWebImage(ByVal ImageTag As HtmlElement) As Image
         Dim BodyElement As mshtml.HTMLBody = CType(WebBrowser1.Document.DomDocument, mshtml.HTMLDocument).body
-        Dim newBody As mshtml.IHTMLControlRange = BodyElement.createControlRange
-        Dim im As mshtml.IHTMLControlElement = ImgeTag.DomElement
-        Dim OldClipBorad As Image = Clipboard.GetImage
-        newBody.add(im)
-        newBody.execCommand("Copy")
+        Dim ControlRange As mshtml.IHTMLControlRange = BodyElement.createControlRange
+        Dim im As mshtml.IHTMLControlElement = ImageTag.DomElement
+        Dim OldClipboard As Image = Clipboard.GetImage
+        ControlRange.add(im)
+        ControlRange.execCommand("Copy")
         Dim myimage As Image = Clipboard.GetImage
         Try
-            Clipboard.SetImage(OldClipBorad)
+            Clipboard.SetImage(OldClipboard)
         Catch ex As Exception
 
         End Try
