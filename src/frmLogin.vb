@@ -129,7 +129,7 @@ Friend Class frmLogin
                 ' stop on the second B, and adjacent contacts with the same name also end the walk.
                 While True
                     Application.DoEvents()
-                    DownKeyDown(Keys.Down)
+                    PressKey(Keys.Down)
                     Application.DoEvents()
                     Threading.Thread.Sleep(40)
                     Application.DoEvents()
@@ -233,7 +233,7 @@ Friend Class frmLogin
                 Application.DoEvents()
                 Threading.Thread.Sleep(200)
                 Application.DoEvents()
-                DownKeyDown(Keys.Enter)
+                PressKey(Keys.Enter)
                 Application.DoEvents()
                 Threading.Thread.Sleep(100)
                 Application.DoEvents()
@@ -248,11 +248,11 @@ Friend Class frmLogin
                 Application.DoEvents()
                 Threading.Thread.Sleep(10)
                 Application.DoEvents()
-                DownKeyDown(Keys.Enter)
+                PressKey(Keys.Enter)
                 Application.DoEvents()
                 Threading.Thread.Sleep(10)
                 Application.DoEvents()
-                DownKeyDown(Keys.Enter)
+                PressKey(Keys.Enter)
                 Application.DoEvents()
                 Threading.Thread.Sleep(10)
                 Application.DoEvents()
@@ -306,7 +306,7 @@ Friend Class frmLogin
     ''' control's window, 10 ms apart. PostMessage queues the messages without waiting for them to
     ''' be handled, and any failure is swallowed.
     ''' </summary>
-    Sub DownKeyDown(ByVal ke As Keys)
+    Sub PressKey(ByVal ke As Keys)
         Dim WM_KEYDOWN As Int32 = &H100
         Dim WM_KEYUP As Int32 = &H101
         Try
