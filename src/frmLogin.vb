@@ -90,7 +90,7 @@ Friend Class frmLogin
                 Application.DoEvents()
                 ' Val turns the selected menu text into seconds; non-numeric text gives 0, which
                 ' means no wait.
-                While Now < WaitTime.AddSeconds(Val(frmMain.ToolStripMenuItemms.SelectedItem.ToString))
+                While Now < WaitTime.AddSeconds(Val(frmMain.ToolStripComboBoxWait.SelectedItem.ToString))
                     Threading.Thread.Sleep(400)
                     Application.DoEvents()
                 End While

@@ -25,7 +25,7 @@ Partial Class frmMain
         Me.components = New System.ComponentModel.Container()
         Dim ListViewGroup1 As System.Windows.Forms.ListViewGroup = New System.Windows.Forms.ListViewGroup("好友", System.Windows.Forms.HorizontalAlignment.Left)
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.ToolStripMenuItemms = New System.Windows.Forms.ToolStripComboBox()
+        Me.ToolStripComboBoxWait = New System.Windows.Forms.ToolStripComboBox()
         Me.使用必读ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.关于ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.加入QQ群ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -44,20 +44,20 @@ Partial Class frmMain
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItemms, Me.使用必读ToolStripMenuItem, Me.关于ToolStripMenuItem, Me.加入QQ群ToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripComboBoxWait, Me.使用必读ToolStripMenuItem, Me.关于ToolStripMenuItem, Me.加入QQ群ToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(602, 28)
         Me.MenuStrip1.TabIndex = 0
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'ToolStripMenuItemms
+        'ToolStripComboBoxWait
         '
-        Me.ToolStripMenuItemms.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ToolStripMenuItemms.Items.AddRange(New Object() {"1秒", "3秒", "5秒", "10秒"})
-        Me.ToolStripMenuItemms.Name = "ToolStripMenuItemms"
-        Me.ToolStripMenuItemms.Size = New System.Drawing.Size(80, 24)
-        Me.ToolStripMenuItemms.ToolTipText = "获取好友时，重新载入网页后等待的秒数"
+        Me.ToolStripComboBoxWait.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ToolStripComboBoxWait.Items.AddRange(New Object() {"1秒", "3秒", "5秒", "10秒"})
+        Me.ToolStripComboBoxWait.Name = "ToolStripComboBoxWait"
+        Me.ToolStripComboBoxWait.Size = New System.Drawing.Size(80, 24)
+        Me.ToolStripComboBoxWait.ToolTipText = "获取好友时，重新载入网页后等待的秒数"
         '
         '使用必读ToolStripMenuItem
         '
@@ -200,7 +200,7 @@ Partial Class frmMain
 
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents ToolStripMenuItemms As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripComboBoxWait As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents 使用必读ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 关于ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 加入QQ群ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -11,7 +11,7 @@ Public Class frmMain
 
     Private Sub frmMain_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         ' BindFriends reads the wait from the selected item and stops at once when there is none.
-        ToolStripMenuItemms.SelectedIndex = 1
+        ToolStripComboBoxWait.SelectedIndex = 1
     End Sub
 
     Private Sub ButtonFriends_Click(sender As System.Object, e As System.EventArgs) Handles ButtonFriends.Click
