@@ -148,13 +148,13 @@ Friend Class frmLogin
                                 ' If adding the image throws, the item is still listed, but
                                 ' without an ImageKey.
                                 Try
-                                    frmMain.ImageList1.Images.Add(CStr(n1.InnerText & "").Trim, im)
-                                    LVI.ImageKey = CStr(n1.InnerText & "").Trim
+                                    frmMain.ImageList1.Images.Add((n1.InnerText & "").Trim, im)
+                                    LVI.ImageKey = (n1.InnerText & "").Trim
                                 Catch ex As Exception
 
                                 End Try
-                                LVI.Name = CStr(n1.InnerText & "").Trim
-                                LVI.Text = CStr(n1.InnerText & "").Trim
+                                LVI.Name = (n1.InnerText & "").Trim
+                                LVI.Text = (n1.InnerText & "").Trim
                                 LVI.Group = frmMain.ListView1.Groups.Item("ListViewGroupFriend")
                                 frmMain.ListView1.Items.Add(LVI)
                                 Continue While
